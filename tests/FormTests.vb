@@ -26,11 +26,13 @@ Public Class FormTests
     <Fact>
     Public Sub AboutMenuItem_ShowsTheModalDialogWithTitleAndVersion_AndOkClosesIt()
         Dim mainForm As Form_Main = My.Forms.Form_Main, about As Form_About = My.Forms.Form_About
-        Dim modal As Boolean, owner As Form = Nothing, caption As String = "", title As String = ""
+        Dim modal, closedByOk As Boolean, owner As Form = Nothing, caption As String = "", title As String = ""
         Dim onShown As EventHandler = Sub(sender, e)
                                           modal = about.Modal : owner = about.Owner
                                           caption = about.Text : title = about.lbl_About1.Text
                                           about.Button_OK.PerformClick()
+                                          closedByOk = Not about.Visible
+                                          If about.Visible Then about.Close()
                                       End Sub
         AddHandler about.Shown, onShown
         Try
@@ -45,7 +47,7 @@ Public Class FormTests
         Assert.Same(mainForm, owner)
         Assert.Equal(expected, caption)
         Assert.Equal(expected, title)
-        Assert.False(about.Visible)
+        Assert.True(closedByOk)
     End Sub
 
     <Fact>
