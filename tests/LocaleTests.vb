@@ -8,10 +8,10 @@ Public Class LocaleTests
 
     Private ReadOnly Docs As String = Path.Combine(Application.StartupPath, "Docs")
 
-    ''' <summary>Runs SetLocales for a language on new default instances, with one file written.</summary>
+    ''' <summary>Runs SetLocales for a language on new default instances, with one file written, if named.</summary>
     Private Sub SetLocalesWith(ByVal language As String, ByVal fileName As String, ByVal ParamArray lines() As String)
-        Dim file As String = Path.Combine(Docs, fileName)
-        System.IO.File.WriteAllLines(file, lines)
+        Dim file As String = If(fileName Is Nothing, Nothing, Path.Combine(Docs, fileName))
+        If file IsNot Nothing Then System.IO.File.WriteAllLines(file, lines)
         My.Forms.Form_Main = Nothing
         My.Forms.Form_About = Nothing
         Utils_LocaleNames.Language = language
@@ -19,7 +19,7 @@ Public Class LocaleTests
             Utils_LocaleNames.SetLocales()
         Finally
             Utils_LocaleNames.Language = "English"
-            System.IO.File.Delete(file)
+            If file IsNot Nothing Then System.IO.File.Delete(file)
         End Try
     End Sub
 
@@ -43,13 +43,13 @@ Public Class LocaleTests
         SetLocalesWith("Japanese", "Language_JPN.txt", "MenuItem_About" & vbTab & "Japanese about")
         Assert.Equal(" Japanese about", My.Forms.Form_Main.MenuItem_About.Text)
 
-        SetLocalesWith("Klingon", "Language_KLN.txt")
+        SetLocalesWith("Klingon", Nothing)
         Assert.Equal(" About", My.Forms.Form_Main.MenuItem_About.Text)
 
         Dim english As String = Path.Combine(Docs, "Language_ENG.txt")
         File.Move(english, english & ".away")
         Try
-            SetLocalesWith("Klingon", "Language_KLN.txt")
+            SetLocalesWith("Klingon", Nothing)
         Finally
             File.Move(english & ".away", english)
         End Try
