@@ -25,8 +25,8 @@ Module Utils_LocaleNames
 
         ' The first three letters of the language name, uppercased, pick the file. For example
         ' "English" gives ENG and "Japanese" gives JPN.
-        Dim LocaleTwoLetters As String = Left(Language, 3).ToUpper.Replace("JAP", "JPN") ' abbreviations pt-br ?
-        Dim LocaleFile As String = PlatformAdjustedFileName(Application.StartupPath & "\Docs\Language_" & LocaleTwoLetters & ".txt", "")
+        Dim LocaleThreeLetters As String = Left(Language, 3).ToUpper.Replace("JAP", "JPN") ' abbreviations pt-br ?
+        Dim LocaleFile As String = PlatformAdjustedFileName(Application.StartupPath & "\Docs\Language_" & LocaleThreeLetters & ".txt", "")
 
 
         If Not My.Computer.FileSystem.FileExists(LocaleFile) Then
