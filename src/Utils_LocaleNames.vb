@@ -137,9 +137,9 @@ Module Utils_LocaleNames
         Dim ar2(rowUpperIdx, colUpperIdx) As String
         copyRows = Math.Min(rowUpperIdx + 1, ar.GetLength(0))
         copyCols = Math.Min(colUpperIdx + 1, ar.GetLength(1))
-        For i2 As Integer = 0 To copyRows - 1
+        For i As Integer = 0 To copyRows - 1
             For j As Integer = 0 To copyCols - 1
-                ar2(i2, j) = ar(i2, j)
+                ar2(i, j) = ar(i, j)
             Next
         Next
         ar = ar2
